@@ -30,7 +30,7 @@ Public Class AxTextToSpeech
     End Sub
 
     Private Sub Spoken(ByVal sender As Object, ByVal e As EventArgs)
-        If Not IsDisposed Then BeginInvoke(New EventHandler(AddressOf RaiseSpeakingDone), Me, e)
+        If IsHandleCreated Then BeginInvoke(New EventHandler(AddressOf RaiseSpeakingDone), Me, e)
     End Sub
 
     Private Sub RaiseSpeakingDone(ByVal sender As Object, ByVal e As EventArgs)
