@@ -15,7 +15,7 @@ namespace MCI
     /// Event interface of the DmciEvents source; no caller raises or handles its events, so it holds
     /// no members.
     /// </summary>
-    [ComVisible(false), TypeLibType(16)]
+    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
     public interface DmciEvents_Event
     {
     }

@@ -6,10 +6,10 @@ namespace MCI
 
     #pragma warning disable 67
 
-    [ComImport, DefaultMember("_Command"), TypeLibType(4304), Guid("B7ABC220-DF71-11CF-8E74-00A0C90F26F8")]
+    [ComImport, DefaultMember("_Command"), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable), Guid("B7ABC220-DF71-11CF-8E74-00A0C90F26F8")]
     public interface Imci
     {
-        [DispId(-552), TypeLibFunc(64)]
+        [DispId(-552), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         void AboutBox();
         [DispId(-550)]
         void Refresh();
@@ -81,11 +81,11 @@ namespace MCI
     /// Coclass for the control; events arrive through DmciEvents, named in ComSourceInterfaces as a
     /// double-null-terminated list.
     /// </summary>
-    [ComImport, DefaultMember("_Command"), TypeLibType(38), Guid("C1A8AF25-1257-101B-8FB0-0020AF039CA3"), ComSourceInterfaces("MCI.DmciEvents\0\0"), ClassInterface(ClassInterfaceType.None)]
+    [ComImport, DefaultMember("_Command"), TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl), Guid("C1A8AF25-1257-101B-8FB0-0020AF039CA3"), ComSourceInterfaces("MCI.DmciEvents\0\0"), ClassInterface(ClassInterfaceType.None)]
     public class MMControlClass : Imci, MMControl, DmciEvents_Event
     {
         // Methods
-        [DispId(-552), TypeLibFunc(64)]
+        [DispId(-552), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void AboutBox();
         [DispId(-550)]
         public virtual extern void Refresh();

@@ -10,7 +10,7 @@ namespace MCI
     /// Late-bound data object handed to drag-and-drop events; members are reached by dispatch ID,
     /// so the DispId values must match the type library.
     /// </summary>
-    [ComImport, TypeLibType(4304), Guid("2334D2B1-713E-11CF-8AE5-00AA00C00905")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable), Guid("2334D2B1-713E-11CF-8AE5-00AA00C00905")]
     public interface IVBDataObject
     {
         [DispId(1)]
@@ -32,7 +32,7 @@ namespace MCI
     /// File list carried by a drag; enumeration goes through dispatch ID -4, the standard IDispatch
     /// slot for a new enumerator.
     /// </summary>
-    [ComImport, TypeLibType(4304), Guid("2334D2B3-713E-11CF-8AE5-00AA00C00905")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable), Guid("2334D2B3-713E-11CF-8AE5-00AA00C00905")]
     public interface IVBDataObjectFiles : IEnumerable
     {
         [DispId(2)]
@@ -44,7 +44,7 @@ namespace MCI
         /// <summary>
         /// The custom marshaler wraps the returned COM enumerator so foreach works over it.
         /// </summary>
-        [DispId(-4), TypeLibFunc(64)]
+        [DispId(-4), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.3300.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new
         IEnumerator GetEnumerator();
