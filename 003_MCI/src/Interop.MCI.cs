@@ -46,8 +46,7 @@ namespace MCI
         /// </summary>
         [DispId(-4), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.3300.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
-        new
-        IEnumerator GetEnumerator();
+        new IEnumerator GetEnumerator();
     }
 
 }
